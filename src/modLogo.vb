@@ -82,7 +82,7 @@ Module modLogo
         End Select
         ' An abbreviation not listed leaves Logo as Nothing, which concatenates as empty, so
         ' logoPath becomes the folder alone. Each call overwrites logoPath.
-        logoPath = "D:\welratro\app\ff_net_08222002\WindowsApplication1\img\" & Logo
+        logoPath = Application.StartupPath & "/img/" & Logo
     End Function
 
 End Module
