@@ -232,7 +232,7 @@ Public Class frmWELRATRODraft
                     Avg = CDbl(Replace(CStr(Avg), ".", ""))
                     Avg = CDbl(Mid(CStr(Avg), 1, decLoc - 1))
                     Avg = CDbl(Replace(CStr(Avg), ".", ""))
-                    decLoc = Len(Avg)
+                    decLoc = Len(CStr(Avg))
                     formatSal(decLoc, CStr(Avg))
                 Else
                     fCost = CStr(Avg)
@@ -380,18 +380,19 @@ Public Class frmWELRATRODraft
         Dim firstItem As Boolean = True
 
         If lvMockDraft.SelectedItems.Count > 0 Then
-            ' The row lookup and addpos both use pos, the position currently chosen in the combo
-            ' box.
-            Dim pRow() As DataRow = ds.Tables(pos).Select("ID=" & lvMockDraft.SelectedItems.Item(0).Text)
-            addpos(pos)
+            ' The row lookup and addpos both use the selected row's own Position column.
+            Dim oldPos As String = lvMockDraft.SelectedItems.Item(0).SubItems(2).Text
+            Dim pRow() As DataRow = ds.Tables(oldPos).Select("ID=" & lvMockDraft.SelectedItems.Item(0).Text)
+            addpos(oldPos)
 
             If posError <> firstItem Then
                 Dim PriceDelete As Double = pRow(0).Item("Price")
-                Dim oldPos As String = pRow(0).Item("Position")
                 Balance = Balance + PriceDelete
-                ' 64000000 is the starting budget, so a balance at or above it would exceed the
+                ' 64000000 is the starting budget, so a balance above it would exceed the
                 ' salary cap.
-                If Balance < 64000000 Then
+                If Balance <= 64000000 Then
+                    Total = Total - PriceDelete
+                    lvMockDraft.SelectedItems.Item(0).Remove()
 
                     ' Removing a player reopens one roster slot, so the average is spread over one
                     ' more player.

@@ -35,6 +35,11 @@ Public Class DraftFormTests
         draft.ComboBox1.SelectedIndex = draft.ComboBox1.Items.IndexOf(position)
     End Sub
 
+    Private Shared Function Pick(ByVal draft As frmWELRATRODraft, ByVal id As String) As List(Of String)
+        draft.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id).Selected = True
+        Return Messages(AddressOf draft.Mock.PerformClick)
+    End Function
+
     Private Shared Function Cells(ByVal item As ListViewItem) As IEnumerable(Of String)
         Return item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text)
     End Function
@@ -42,6 +47,14 @@ Public Class DraftFormTests
     Private Shared Function Vitals(ByVal draft As frmWELRATRODraft) As String
         Return String.Join(" ", draft.lblRunningTotalDisplay.Text, draft.lblRemainingBalanceDis.Text, draft.lblAvgDis.Text,
                            draft.lblQB.Text, draft.lblRB.Text, draft.lblWR.Text, draft.lblTE.Text, draft.lblK.Text)
+    End Function
+
+    ' Picks a player who must be refused: checks that nothing changed and returns the one message.
+    Private Shared Function Refused(ByVal draft As frmWELRATRODraft, ByVal id As String) As String
+        Dim before = Vitals(draft) & " " & draft.lvMockDraft.Items.Count
+        Dim shown = Pick(draft, id)
+        Assert.Equal(before, Vitals(draft) & " " & draft.lvMockDraft.Items.Count)
+        Return Assert.Single(shown)
     End Function
 
     Private Shared Function Bio(ByVal draft As frmWELRATRODraft, ByVal position As String, ByVal id As String, ByVal doubleClick As Boolean) As frmPLayerBio
@@ -136,6 +149,59 @@ Public Class DraftFormTests
         Assert.Equal("65%", modFormatSal.fQBPerc)
         modFormatSal.formatAvg_Perc("RB", "12.345")
         Assert.Equal("12.3", modFormatSal.f_WR_RB_TE_Avg)
+    End Sub
+
+    <Fact>
+    Public Sub AddToMockDraftAddsTheRowAndShowsTheAverageLeft()
+        Using draft = OpenDraft()
+            Assert.Empty(Pick(draft, "1"))
+            Assert.Equal({"1", "Marcus Thorne", "QB", "19900000"}, Cells(draft.lvMockDraft.Items(0)))
+            Assert.Equal("19900000 44100000 $3,392,307 1 4 4 2 2", Vitals(draft))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThirdQuarterbackIsRefusedAndChangesNothing()
+        Using draft = OpenDraft()
+            Pick(draft, "1")
+            Pick(draft, "2")
+            Assert.Equal("WELRATRO Error Message|You already have selected your two QB's, please delete one out of the mock draft!", Refused(draft, "3"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PickOverTheBudgetIsRefusedAndChangesNothing()
+        Using draft = OpenDraft()
+            Pick(draft, "1")
+            Pick(draft, "2")
+            Choose(draft, "RB")
+            Pick(draft, "1")
+            Assert.StartsWith("WELRATRO Error Message|This would give you a neagtive balance", Refused(draft, "2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAfterSwitchingPositionTakesOffTheSelectedPick()
+        Using draft = OpenDraft()
+            Pick(draft, "1")
+            Choose(draft, "RB")
+            Pick(draft, "2")
+            draft.lvMockDraft.Items(0).Selected = True
+            Assert.Empty(Messages(AddressOf draft.DeleteMock.PerformClick))
+            Assert.Equal({"2"}, draft.lvMockDraft.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            Assert.Equal("12600000 51400000 " & CStr(51400000 / 13) & " 2 3 4 2 2", Vitals(draft))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletingTheOnlyPickRestoresTheFullBudget()
+        Using draft = OpenDraft()
+            Pick(draft, "1")
+            draft.lvMockDraft.Items(0).Selected = True
+            Assert.Empty(Messages(AddressOf draft.DeleteMock.PerformClick))
+            Assert.Empty(draft.lvMockDraft.Items)
+            Assert.Equal("0 64000000 " & CStr(64000000 / 14) & " 2 4 4 2 2", Vitals(draft))
+        End Using
     End Sub
 
 End Class
