@@ -35,8 +35,12 @@ Public Class DraftFormTests
         draft.ComboBox1.SelectedIndex = draft.ComboBox1.Items.IndexOf(position)
     End Sub
 
-    Private Shared Function Pick(ByVal draft As frmWELRATRODraft, ByVal id As String) As List(Of String)
+    Private Shared Sub SelectPlayer(ByVal draft As frmWELRATRODraft, ByVal id As String)
         draft.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id).Selected = True
+    End Sub
+
+    Private Shared Function Pick(ByVal draft As frmWELRATRODraft, ByVal id As String) As List(Of String)
+        SelectPlayer(draft, id)
         Return Messages(AddressOf draft.Mock.PerformClick)
     End Function
 
@@ -59,7 +63,7 @@ Public Class DraftFormTests
 
     Private Shared Function Bio(ByVal draft As frmWELRATRODraft, ByVal position As String, ByVal id As String, ByVal doubleClick As Boolean) As frmPLayerBio
         If position <> "QB" Then Choose(draft, position)
-        draft.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id).Selected = True
+        SelectPlayer(draft, id)
         If doubleClick Then
             GetType(ListView).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(draft.ListView1, {EventArgs.Empty})
         Else
