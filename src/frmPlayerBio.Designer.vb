@@ -7,6 +7,10 @@ Partial Class frmPLayerBio
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            ' The team logo was loaded from file for this form, so it is released with it.
+            If Not (lbltmIcon.Image Is Nothing) Then
+                lbltmIcon.Image.Dispose()
+            End If
         End If
         MyBase.Dispose(disposing)
     End Sub

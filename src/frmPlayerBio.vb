@@ -214,7 +214,7 @@ Public Class frmPLayerBio
         'setting paths for logos
         logoPath = modLogo.logoPath
         ' Image.FromFile throws if the file is missing, and keeps the file open while the image is
-        ' in use.
+        ' in use; the form's Dispose releases it.
         img = Image.FromFile(logoPath)
         lbltmIcon.Image = img
 

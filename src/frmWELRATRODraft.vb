@@ -60,7 +60,8 @@ Public Class frmWELRATRODraft
 
         ListView1.View = View.Details
         ListView1.LabelEdit = False
-        ListView1.LabelEdit = True
+        ' The ID text builds the row filter for Bio and Mock, so it is not editable.
+        ListView1.LabelEdit = False
         ListView1.AllowColumnReorder = True
         ListView1.CheckBoxes = True
         ListView1.FullRowSelect = True
@@ -72,7 +73,8 @@ Public Class frmWELRATRODraft
         ListView1.Columns.Add("Price", -2, HorizontalAlignment.Left)
 
         '**********Draft Set up***************
-        lvMockDraft.LabelEdit = True
+        ' The ID text builds the row filter for Delete, so it is not editable.
+        lvMockDraft.LabelEdit = False
         lvMockDraft.AllowColumnReorder = True
         lvMockDraft.GridLines = True
         lvMockDraft.View = View.Details
@@ -193,6 +195,13 @@ Public Class frmWELRATRODraft
         Dim item As ListViewItem
         Dim firstItem As Boolean = True
         If ListView1.SelectedItems.Count > 0 Then
+            ' A player already on the mock draft, same ID and position, is not drafted again.
+            For Each item In lvMockDraft.Items
+                If item.Text = ListView1.SelectedItems.Item(0).Text And item.SubItems(2).Text = pos Then
+                    MsgBox("This player is already in your mock draft, please pick another one!", MsgBoxStyle.Critical, "WELRATRO Error Message")
+                    Exit Sub
+                End If
+            Next
             Dim pRow() As DataRow = ds.Tables(pos).Select("ID=" & ListView1.SelectedItems.Item(0).Text)
             price = CDbl(pRow(0).Item("Price"))
             Total = Total + price
@@ -219,9 +228,9 @@ Public Class frmWELRATRODraft
 
                 Dim decLoc As Integer
                 ' 14 is the full roster (2 QB + 4 RB + 4 WR + 2 TE + 2 K), so this counts the open
-                ' slots after the player just added.
+                ' slots after the player just added. With no slot left, the average is 0.
                 remplayers = 14 - lvMockDraft.Items.Count
-                Avg = CDbl(Balance / remplayers)
+                If remplayers > 0 Then Avg = CDbl(Balance / remplayers) Else Avg = 0
                 ' Avg is cut to its whole-number digits. For example, 64000000 / 14 =
                 ' 4571428.5714..., the point sits at position 8, and the first 7 digits, 4571428,
                 ' are kept.
@@ -408,6 +417,9 @@ Public Class frmWELRATRODraft
 
                 Else
                     MsgBox("This would make your salary cap equal to more than allowed", MsgBoxStyle.Critical, "WELRATRO Error Message")
+                    ' The refused delete puts the balance and the position count back.
+                    Balance = Balance - PriceDelete
+                    subpos(oldPos)
                 End If
             Else
                 Exit Sub

@@ -174,6 +174,17 @@ Public Class DraftFormTests
     End Sub
 
     <Fact>
+    Public Sub SamePlayerIsDraftedOnceAndAnotherPositionsSameIdIsNot()
+        Using draft = OpenDraft()
+            Pick(draft, "1")
+            Assert.Equal("WELRATRO Error Message|This player is already in your mock draft, please pick another one!", Refused(draft, "1"))
+            Choose(draft, "RB")
+            Assert.Empty(Pick(draft, "1"))
+            Assert.Equal(2, draft.lvMockDraft.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PickOverTheBudgetIsRefusedAndChangesNothing()
         Using draft = OpenDraft()
             Pick(draft, "1")
