@@ -133,7 +133,7 @@ Public Class frmWELRATRODraft
 
         End Try
         ListView1.View = View.Details
-        ListView1.LabelEdit = True
+        ListView1.LabelEdit = False
         ListView1.AllowColumnReorder = True
         ListView1.FullRowSelect = True
         ListView1.GridLines = True
