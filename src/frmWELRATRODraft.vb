@@ -28,22 +28,22 @@ Public Class frmWELRATRODraft
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This matches the QB table loaded below, so Bio and Mock work before any combo box
         ' change.
-        pos = ("QB")
+        pos = "QB"
         Balance = 64000000
         ' This is 64000000 / 14, the full budget spread over all 14 open roster slots.
-        Avg = CDbl(4571428.5714285715893554688)
+        Avg = 4571428.5714285715893554688
         Total = 0
         'Here is the stuff
         lblAvgDis.Text = CStr(Avg)
         lblRemainingBalanceDis.Text = CStr(Balance)
-        lblRunningTotalDisplay.Text = CStr(0)
+        lblRunningTotalDisplay.Text = "0"
         'end here
         'Ok this section fills the players need for qb, wr, te....
-        lblQB.Text = CStr(2)
-        lblWR.Text = CStr(4)
-        lblRB.Text = CStr(4)
-        lblTE.Text = CStr(2)
-        lblK.Text = CStr(2)
+        lblQB.Text = "2"
+        lblWR.Text = "4"
+        lblRB.Text = "4"
+        lblTE.Text = "2"
+        lblK.Text = "2"
         'for all declaring and filling a listview
         Dim mySqlConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\db\dbff.mdb"
         Dim myAdapter As OleDb.OleDbDataAdapter
@@ -59,7 +59,6 @@ Public Class frmWELRATRODraft
         dTbl = ds.Tables("QB")
 
         ListView1.View = View.Details
-        ListView1.LabelEdit = False
         ' The ID text builds the row filter for Bio and Mock, so it is not editable.
         ListView1.LabelEdit = False
         ListView1.AllowColumnReorder = True
@@ -121,10 +120,10 @@ Public Class frmWELRATRODraft
             If Array.IndexOf(New String() {"K", "QB", "RB", "TE", "WR"}, pos) < 0 Then
                 Exit Sub
             End If
-            Dim myqlConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\db\dbff.mdb"
+            Dim mySqlConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\db\dbff.mdb"
             Dim myAdapter As OleDb.OleDbDataAdapter
             Dim mySqlConnection As OleDbConnection = New OleDbConnection
-            mySqlConnection.ConnectionString = myqlConnectionString
+            mySqlConnection.ConnectionString = mySqlConnectionString
             myAdapter = New OleDb.OleDbDataAdapter("Select * from " & pos, mySqlConnection)
             ' The table is added under the position name before Fill, so later lookups by pos find
             ' it.
@@ -193,7 +192,6 @@ Public Class frmWELRATRODraft
 
     Private Sub Mock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mock.Click
         Dim item As ListViewItem
-        Dim firstItem As Boolean = True
         If ListView1.SelectedItems.Count > 0 Then
             ' A player already on the mock draft, same ID and position, is not drafted again.
             For Each item In lvMockDraft.Items
@@ -215,9 +213,9 @@ Public Class frmWELRATRODraft
                 Exit Sub
             End If
             subpos(pos)
-            ' firstItem is always True, so this branch runs only when subpos left posError False,
-            ' meaning the position still had an open slot.
-            If posError <> firstItem Then
+            ' This branch runs only when subpos left posError False, meaning the position still had
+            ' an open slot.
+            If Not posError Then
 
                 item = lvMockDraft.Items.Add(pRow(0).Item("ID"))
                 item.SubItems.Add(pRow(0).Item("Name"))
@@ -230,7 +228,7 @@ Public Class frmWELRATRODraft
                 ' 14 is the full roster (2 QB + 4 RB + 4 WR + 2 TE + 2 K), so this counts the open
                 ' slots after the player just added. With no slot left, the average is 0.
                 remplayers = 14 - lvMockDraft.Items.Count
-                If remplayers > 0 Then Avg = CDbl(Balance / remplayers) Else Avg = 0
+                If remplayers > 0 Then Avg = Balance / remplayers Else Avg = 0
                 ' Avg is cut to its whole-number digits. For example, 64000000 / 14 =
                 ' 4571428.5714..., the point sits at position 8, and the first 7 digits, 4571428,
                 ' are kept.
@@ -248,7 +246,7 @@ Public Class frmWELRATRODraft
                 End If
 
 
-                lblAvgDis.Text = (fCost)
+                lblAvgDis.Text = fCost
                 lblRemainingBalanceDis.Text = CStr(Balance)
                 lblRunningTotalDisplay.Text = CStr(Total)
             Else
@@ -386,15 +384,13 @@ Public Class frmWELRATRODraft
     End Sub
 
     Private Sub DeleteMock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteMock.Click
-        Dim firstItem As Boolean = True
-
         If lvMockDraft.SelectedItems.Count > 0 Then
             ' The row lookup and addpos both use the selected row's own Position column.
             Dim oldPos As String = lvMockDraft.SelectedItems.Item(0).SubItems(2).Text
             Dim pRow() As DataRow = ds.Tables(oldPos).Select("ID=" & lvMockDraft.SelectedItems.Item(0).Text)
             addpos(oldPos)
 
-            If posError <> firstItem Then
+            If Not posError Then
                 Dim PriceDelete As Double = pRow(0).Item("Price")
                 Balance = Balance + PriceDelete
                 ' 64000000 is the starting budget, so a balance above it would exceed the
@@ -406,7 +402,7 @@ Public Class frmWELRATRODraft
                     ' Removing a player reopens one roster slot, so the average is spread over one
                     ' more player.
                     remplayers = remplayers + 1
-                    Avg = CDbl(Balance / remplayers)
+                    Avg = Balance / remplayers
 
                     ' Here the average is shown unrounded, unlike the truncated value shown after
                     ' an add.
