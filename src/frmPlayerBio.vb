@@ -2,10 +2,10 @@ Public Class frmPLayerBio
 
     Public bioArg As String
 
-    Public Sub New(ByVal a As String)
+    Public Sub New(ByVal playerInfo As String)
         MyBase.New()
 
-        bioArg = a
+        bioArg = playerInfo
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
@@ -24,15 +24,17 @@ Public Class frmPLayerBio
         Dim sal As String
         Dim Pos As String
         Dim tmName As String
-        Dim Yards As String
+        Dim RYards As String
         Dim PYards As String
-        Dim Avg As String
+        Dim CompPerc As String
         Dim PComp As String
         Dim INTs As String
         Dim Atts As String
         Dim AttAvg As String
         Dim Touch As String
-        Dim PTouch As String
+        Dim RecYards As String
+        Dim Recs As String
+        Dim RecAvg As String
         Dim Pats As String
         Dim FGs As String
         Dim FGMiss As String
@@ -51,12 +53,12 @@ Public Class frmPLayerBio
             fplayerName = playerArr(0)
             sal = playerArr(1)
             tmName = playerArr(3)
-            PYards = playerArr(4)
+            PComp = playerArr(4)
             INTs = playerArr(5)
-            Avg = playerArr(6)
-            Yards = playerArr(7)
+            CompPerc = playerArr(6)
+            PYards = playerArr(7)
             Touch = playerArr(8)
-            PComp = playerArr(9)
+            RYards = playerArr(9)
 
             Dim sLength As Integer
             sLength = Len(sal)
@@ -64,7 +66,7 @@ Public Class frmPLayerBio
             ' reads that field.
             Call modFormatSal.formatSal(sLength, sal)
             ' For QB the result comes back through modFormatSal.fQBPerc, read below.
-            Call modFormatSal.formatAvg_Perc(Pos, Avg)
+            Call modFormatSal.formatAvg_Perc(Pos, CompPerc)
 
             Label3.Text = "Passing Yards:"
             Label4.Text = "Completions:"
@@ -73,27 +75,27 @@ Public Class frmPLayerBio
             Label7.Text = "Rushing Yards:"
             lblPrice.Text = modFormatSal.fCost
             lblTD.Text = Touch
-            lblPos1.Text = Yards
-            lblPos2.Text = PYards
+            lblPos1.Text = PYards
+            lblPos2.Text = PComp
             lblPos3.Text = modFormatSal.fQBPerc
             lblPos4.Text = INTs
-            lblPos5.Text = PComp
+            lblPos5.Text = RYards
 
 
         ElseIf Pos = "RB" Then
             fplayerName = playerArr(0)
             sal = playerArr(1)
             tmName = playerArr(3)
-            PTouch = playerArr(4)
-            PComp = playerArr(5)
-            PYards = playerArr(6)
-            Yards = playerArr(7)
+            Atts = playerArr(4)
+            RYards = playerArr(5)
+            AttAvg = playerArr(6)
+            RecYards = playerArr(7)
             Touch = playerArr(8)
-            AttAvg = playerArr(9)
+            Recs = playerArr(9)
 
             ' RB formats index 6, and the result is shown as the rushing average through
             ' f_WR_RB_TE_Avg.
-            Call modFormatSal.formatAvg_Perc(Pos, PYards)
+            Call modFormatSal.formatAvg_Perc(Pos, AttAvg)
             Dim sLength As Integer
             sLength = Len(sal)
             Call modFormatSal.formatSal(sLength, sal)
@@ -105,29 +107,29 @@ Public Class frmPLayerBio
             Label7.Text = "Receptions:"
             lblPrice.Text = modFormatSal.fCost
             lblTD.Text = Touch
-            lblPos1.Text = PComp
+            lblPos1.Text = RYards
             lblPos2.Text = modFormatSal.f_WR_RB_TE_Avg
-            lblPos3.Text = PTouch
-            lblPos4.Text = Yards
-            lblPos5.Text = AttAvg
+            lblPos3.Text = Atts
+            lblPos4.Text = RecYards
+            lblPos5.Text = Recs
 
 
         ElseIf Pos = "WR" Then
             fplayerName = playerArr(0)
             sal = playerArr(1)
             tmName = playerArr(3)
-            AttAvg = playerArr(4)
-            Atts = playerArr(5)
-            PComp = playerArr(6)
-            Yards = playerArr(7)
+            Recs = playerArr(4)
+            RecYards = playerArr(5)
+            RYards = playerArr(6)
+            RecAvg = playerArr(7)
             Touch = playerArr(8)
-            PTouch = playerArr(9)
+            AttAvg = playerArr(9)
 
             Dim sLength As Integer
             sLength = Len(sal)
             Call modFormatSal.formatSal(sLength, sal)
             ' WR and TE format index 7, and the result comes back through f_WR_RB_TE_Avg.
-            Call modFormatSal.formatAvg_Perc(Pos, Yards)
+            Call modFormatSal.formatAvg_Perc(Pos, RecAvg)
 
             Label3.Text = "Receiving Yards:"
             Label4.Text = "Receptions:"
@@ -136,28 +138,28 @@ Public Class frmPLayerBio
             Label7.Text = "Rushing Average:"
             lblPrice.Text = modFormatSal.fCost
             lblTD.Text = Touch
-            lblPos1.Text = Atts
-            lblPos2.Text = AttAvg
+            lblPos1.Text = RecYards
+            lblPos2.Text = Recs
             lblPos3.Text = modFormatSal.f_WR_RB_TE_Avg
-            lblPos4.Text = PComp
-            lblPos5.Text = PTouch
+            lblPos4.Text = RYards
+            lblPos5.Text = AttAvg
 
 
         ElseIf Pos = "TE" Then
             fplayerName = playerArr(0)
             sal = playerArr(1)
             tmName = playerArr(3)
-            AttAvg = playerArr(4)
-            Atts = playerArr(5)
-            PComp = playerArr(6)
-            Yards = playerArr(7)
+            Recs = playerArr(4)
+            RecYards = playerArr(5)
+            RYards = playerArr(6)
+            RecAvg = playerArr(7)
             Touch = playerArr(8)
-            PTouch = playerArr(9)
+            AttAvg = playerArr(9)
 
             Dim sLength As Integer
             sLength = Len(sal)
             Call modFormatSal.formatSal(sLength, sal)
-            Call modFormatSal.formatAvg_Perc(Pos, Yards)
+            Call modFormatSal.formatAvg_Perc(Pos, RecAvg)
 
             Label3.Text = "Receiving Yards:"
             Label4.Text = "Receptions:"
@@ -166,11 +168,11 @@ Public Class frmPLayerBio
             Label7.Text = "Rushing Average:"
             lblPrice.Text = modFormatSal.fCost
             lblTD.Text = Touch
-            lblPos1.Text = Atts
-            lblPos2.Text = AttAvg
+            lblPos1.Text = RecYards
+            lblPos2.Text = Recs
             lblPos3.Text = modFormatSal.f_WR_RB_TE_Avg
-            lblPos4.Text = PComp
-            lblPos5.Text = PTouch
+            lblPos4.Text = RYards
+            lblPos5.Text = AttAvg
 
         ElseIf Pos = "K" Then
             fplayerName = playerArr(0)
@@ -178,9 +180,9 @@ Public Class frmPLayerBio
             tmName = playerArr(3)
             FGs = playerArr(4)
             Pats = playerArr(5)
-            FGMiss = playerArr(6)
-            PatMiss = playerArr(7)
-            FG50 = playerArr(8)
+            FG50 = playerArr(6)
+            FGMiss = playerArr(7)
+            PatMiss = playerArr(8)
 
             Dim sLength As Integer
             sLength = Len(sal)
@@ -201,9 +203,9 @@ Public Class frmPLayerBio
             lblPrice.Text = modFormatSal.fCost
             lblPos1.Text = FGs
             lblPos2.Text = Pats
-            lblPos3.Text = FGMiss
-            lblPos4.Text = PatMiss
-            lblPos5.Text = FG50
+            lblPos3.Text = FG50
+            lblPos4.Text = FGMiss
+            lblPos5.Text = PatMiss
 
 
         End If
