@@ -30,16 +30,16 @@ Module modFormatSal
         End Select
 
     End Sub
-    Public Sub formatAvg_Perc(ByVal position As String, ByVal i As String)
+    Public Sub formatAvg_Perc(ByVal position As String, ByVal avgPerc As String)
         Select Case position
             Case Is = "QB"
                 ' Keeps characters 3 and 4, so "0.6512" shows as "65%".
-                i = Mid(i, 3, 2)
-                fQBPerc = i & "%"
+                avgPerc = Mid(avgPerc, 3, 2)
+                fQBPerc = avgPerc & "%"
             Case Else
                 ' Keeps the first four characters, so "12.345" shows as "12.3".
-                i = Mid(i, 1, 4)
-                f_WR_RB_TE_Avg = i
+                avgPerc = Mid(avgPerc, 1, 4)
+                f_WR_RB_TE_Avg = avgPerc
         End Select
     End Sub
 

@@ -6,10 +6,8 @@ Module modLogo
     ''' Maps a team abbreviation to an icon file name and stores the full path in logoPath, which
     ''' callers read afterwards. Matching is on the exact abbreviation text, with no trimming.
     ''' </summary>
-    Public Function getLogo(ByVal tm As String) As String
+    Public Function getLogo(ByVal abbTeam As String) As String
         Dim Logo As String
-        Dim abbTeam As String
-        abbTeam = (tm)
         ' Adding a team needs a case here and an icon of that name in the img folder.
         Select Case abbTeam
             Case Is = "ARI"
